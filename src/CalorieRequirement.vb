@@ -5,7 +5,7 @@
 Public Class CalorieRequirement
     ''' <summary>
     ''' These stay as raw text. Each comparison and formula below converts them to Double at run
-    ''' time, so every box must hold numeric text when Calculate is clicked.
+    ''' time, so Calculate_Click takes text that isn't numeric, such as an empty box, as -1.
     ''' </summary>
     Dim ageValue As String
     Dim weightValue As String
@@ -17,9 +17,10 @@ Public Class CalorieRequirement
     ''' </summary>
     Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
 
-        ageValue = TextBox1.Text
-        weightValue = TextBox2.Text
-        heightValue = TextBox3.Text
+        ' Empty or non-numeric text gets the same warning as a negative value.
+        ageValue = If(IsNumeric(TextBox1.Text), TextBox1.Text, "-1")
+        weightValue = If(IsNumeric(TextBox2.Text), TextBox2.Text, "-1")
+        heightValue = If(IsNumeric(TextBox3.Text), TextBox3.Text, "-1")
 
         ' Needs kilograms and CMs both selected. Male, 70 kg, 175 cm, 30 years gives 700 + 1093.75
         ' - 150 + 5 = 1648.75. Choose.Text must equal an item string exactly; the default "Choose"
@@ -108,7 +109,7 @@ Public Class CalorieRequirement
             TextBox1.Text = ""
         End If
         ' A value of 0 neither sets nor clears a warning, so an older warning stays. It also skips
-        ' every formula.
+        ' every formula, and the figure is cleared below.
         If ageValue > 0 Then
             label6.Text = ""
         End If
@@ -118,13 +119,13 @@ Public Class CalorieRequirement
         If heightValue > 0 Then
             Label8.Text = ""
         End If
-        If ageValue < 0 Then
+        If ageValue <= 0 Then
             Label3.Text = ""
         End If
-        If weightValue < 0 Then
+        If weightValue <= 0 Then
             Label3.Text = ""
         End If
-        If heightValue < 0 Then
+        If heightValue <= 0 Then
             Label3.Text = ""
         End If
 

@@ -66,7 +66,7 @@ Public Class CalorieRequirementTests
     <InlineData("TextBox1", "label6")>
     <InlineData("TextBox2", "Label7")>
     <InlineData("TextBox3", "Label8")>
-    Public Sub NegativeValueWarnsEmptiesItsBoxAndClearsTheFigureUntilAValidClick(box As String, label As String)
+    Public Sub NegativeOrEmptyValueWarnsEmptiesItsBoxAndClearsTheFigureUntilAValidClick(box As String, label As String)
         Using form = Shown()
             Fill(form, "Male", "RadioButton1", "RadioButton3", "30", "70", "175")
             Find(form, box).Text = "-1"
@@ -74,6 +74,10 @@ Public Class CalorieRequirementTests
             Assert.Equal(Warning, Find(form, label).Text)
             Assert.Equal("", Find(form, box).Text)
             Assert.Equal("", Find(form, "Label3").Text)
+
+            ' The emptied box is not numeric: a second click warns again.
+            Press(form)
+            Assert.Equal(Warning, Find(form, label).Text)
 
             Fill(form, "Male", "RadioButton1", "RadioButton3", "30", "70", "175")
             Assert.Equal("", Find(form, label).Text)
