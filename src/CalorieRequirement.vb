@@ -104,7 +104,7 @@ Public Class CalorieRequirement
             TextBox3.Text = ""
         End If
 
-        If ageValue < 0 AndAlso ageValue < 0 Then
+        If ageValue < 0 Then
             label6.Text = "You have entered unacceptable value"
             TextBox1.Text = ""
         End If
